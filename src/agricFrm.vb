@@ -1,0 +1,3 @@
+Public Class agricFrm
+
+End Class
