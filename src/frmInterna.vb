@@ -1,0 +1,3 @@
+Public Class frmInterna
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmTourism
+
+End Class

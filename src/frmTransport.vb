@@ -1,0 +1,3 @@
+Public Class frmTransport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class petDashboardFrm
+
+End Class
