@@ -86,7 +86,7 @@ Public Class frmMain
     End Sub
 
     Private Sub AddDepartmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddDepartmentToolStripMenuItem.Click
-        My.Forms.NewDepartment.ShowDialog()
+        My.Forms.frmAddDepartment.ShowDialog()
     End Sub
     Private Sub ViewDepartmentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewDepartmentsToolStripMenuItem.Click
         My.Forms.frmViewDepartment.ShowDialog()
