@@ -65,7 +65,7 @@ Public Class LoginForm
 
                 frmMain.ToolStripStatusLabel2.Text = UserTextField.Text
                 Me.Hide()
-                If (aParam3.Value = "Admin ") Then
+                If (aParam3.Value = "Admin") Then
                     frmMain.Show()
                 End If
 
