@@ -119,7 +119,27 @@ Public Class registration
     End Sub
 
     Private Sub updateBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updateBtn.Click
-
+        Try
+            con = New OleDbConnection(cs)
+            con.Open()
+            cmd = New OleDbCommand("UPDATE registration SET username=@d1, [password]=@d2, role=@d3, department=@d4 WHERE ID=@d5", con)
+            cmd.Parameters.AddWithValue("@d1", Trim(userTextField.Text))
+            cmd.Parameters.AddWithValue("@d2", Trim(passTextField.Text))
+            cmd.Parameters.AddWithValue("@d3", Trim(roleTextField.Text))
+            cmd.Parameters.AddWithValue("@d4", Trim(departmentTextField.Text))
+            cmd.Parameters.AddWithValue("@d5", Trim(userID.Text))
+            If cmd.ExecuteNonQuery > 0 Then
+                MessageBox.Show("Successfully Updated", "Records", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Else
+                MsgBox("Sorry no record updated")
+            End If
+            con.Close()
+            updateBtn.Enabled = False
+            deleteBtn.Enabled = False
+            fillCombo()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub getDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles getDetails.Click
