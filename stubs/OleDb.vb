@@ -23,6 +23,7 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' |DataDirectory| is the AppDomain's "DataDirectory" value, else the program's folder.
+        ''' Write-ahead logging lets one connection write while another still reads.
         ''' </summary>
         Public Property ConnectionString As String
             Get
@@ -33,7 +34,7 @@ Namespace Global.System.Data.OleDb
                 Dim builder As New Common.DbConnectionStringBuilder With {.ConnectionString = value}
                 Dim folder As Object = If(AppDomain.CurrentDomain.GetData("DataDirectory"), AppDomain.CurrentDomain.BaseDirectory)
                 dataFile = CStr(builder("Data Source")).Replace("|DataDirectory|", CStr(folder)).Replace("\"c, Path.DirectorySeparatorChar)
-                Sqlite.ConnectionString = "Data Source=" & dataFile
+                Sqlite.ConnectionString = "Data Source=" & dataFile & ";Journal Mode=WAL"
             End Set
         End Property
 
@@ -45,14 +46,14 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' A missing data file is made from the schema, as the shipped database would have been
-        ''' there. Write-ahead logging lets one connection write while another still reads.
+        ''' there.
         ''' </summary>
         Public Sub Open()
             Dim isNew As Boolean = Not File.Exists(dataFile)
             Sqlite.Open()
             If isNew Then
                 Dim schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "economic_growth.sql")
-                Using create As New SqliteCommand("PRAGMA journal_mode=WAL;" & File.ReadAllText(schema), Sqlite)
+                Using create As New SqliteCommand(File.ReadAllText(schema), Sqlite)
                     create.ExecuteNonQuery()
                 End Using
             End If
