@@ -1,0 +1,152 @@
+Imports System.Reflection
+
+Public Class AccountTests
+
+    Private Shared Function OpenRegistration(ByVal app As App) As Form
+        app.Login("admin", "admin", "Admin")
+        app.Menu("Users", "Add Users")
+        Return app.Window("registration")
+    End Function
+
+    Private Shared Sub Fill(ByVal app As App, ByVal form As Form, ByVal id As String, ByVal user As String, ByVal password As String, ByVal department As String)
+        app.Type(form, "userID", id)
+        app.Type(form, "userTextField", user)
+        app.Type(form, "passTextField", password)
+        app.Type(form, "roleTextField", department)
+        app.Type(form, "departmentTextField", department)
+    End Sub
+
+    Private Shared Function Enabled(ByVal app As App, ByVal form As Form, ByVal name As String) As Boolean
+        Return app.Ui(Function() app.Find(form, name).Enabled)
+    End Function
+
+    ''' <summary>The usernames that a list window's grid shows.</summary>
+    Private Shared Function Listed(ByVal app As App, ByVal window As String) As String()
+        Dim form As Form = app.Window(window)
+        Return app.Ui(Function() CType(app.Find(form, "DataGridView1"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("username").Value)).ToArray())
+    End Function
+
+    ''' <summary>Get Data, then a double-click on the account's row in userDetails.</summary>
+    Private Shared Function Pick(ByVal app As App, ByVal registration As Form, ByVal user As String) As Form
+        app.Click(registration, "getDetails")
+        Dim details As Form = app.Window("userDetails")
+        app.Ui(Sub()
+                   Dim grid As DataGridView = CType(app.Find(details, "DataGridView1"), DataGridView)
+                   Dim row As Integer = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("username").Value) = user).Index
+                   GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row)})
+               End Sub)
+        Return app.Window("registration")
+    End Function
+
+    <Fact>
+    Public Sub SaveAddsAnAccountThatViewUsersAndTheUsernameListShow()
+        Using app As New App
+            Dim registration As Form = OpenRegistration(app)
+            Fill(app, registration, "2", "clerk", "secret", "Agriculture")
+            app.Click(registration, "saveBtn")
+            Assert.Equal("Successfully registered", app.Answer())
+            Assert.Equal({"1|admin|admin|Admin|Admin|8/1/2026", "2|clerk|secret|Agriculture|Agriculture|" & Date.Today.ToShortDateString()}, app.Query("SELECT * FROM registration ORDER BY ID"))
+            Assert.Contains("clerk", app.Ui(Function() CType(app.Find(registration, "userTextField"), ComboBox).Items.Cast(Of String).ToArray()))
+            app.Ui(Sub() registration.Close())
+            app.Menu("Users", "View Users")
+            Assert.Equal({"admin", "clerk"}, Listed(app, "userDetails"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesAnEmptyBoxAndAnExistingUserNameOrID()
+        Using app As New App
+            Dim registration As Form = OpenRegistration(app)
+            Dim messages As New List(Of String)
+            For Each box As String In {"userID", "userTextField", "passTextField", "roleTextField", "departmentTextField"}
+                Fill(app, registration, "2", "clerk", "secret", "Agriculture")
+                app.Type(registration, box, "")
+                app.Click(registration, "saveBtn")
+                messages.Add(app.Answer())
+            Next
+            Assert.Equal({"Please enter user ID", "Please enter user name", "Please enter password", "Please enter role", "Please enter department."}, messages)
+            Fill(app, registration, "2", "admin", "secret", "Agriculture")
+            app.Click(registration, "saveBtn")
+            Assert.Equal("User Name or ID already Exist", app.Answer())
+            Fill(app, registration, "1", "clerk", "secret", "Agriculture")
+            app.Click(registration, "saveBtn")
+            Assert.Equal("User Name or ID already Exist", app.Answer())
+            Assert.Equal({"admin"}, app.Query("SELECT username FROM registration"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewClearsTheBoxesAndTurnsSaveBackOn()
+        Using app As New App
+            Dim registration As Form = OpenRegistration(app)
+            Fill(app, registration, "2", "clerk", "secret", "Agriculture")
+            app.Click(registration, "saveBtn")
+            app.Answer()
+            Assert.False(Enabled(app, registration, "saveBtn"))
+            app.Click(registration, "newRecords")
+            Assert.Equal({"", "", "", ""}, {"userTextField", "passTextField", "roleTextField", "departmentTextField"}.Select(Function(box) app.Text(registration, box)).ToArray())
+            Assert.True(Enabled(app, registration, "saveBtn"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingAnAccountFromGetDataFillsTheBoxesForUpdateAndDelete()
+        Using app As New App
+            app.Query("INSERT INTO registration VALUES (2, 'clerk', 'secret', 'Tourism', 'Tourism', '')")
+            Dim registration As Form = Pick(app, OpenRegistration(app), "clerk")
+            Assert.Equal({"2", "clerk", "secret", "Tourism", "Tourism"}, {"userID", "userTextField", "passTextField", "roleTextField", "departmentTextField"}.Select(Function(box) app.Text(registration, box)).ToArray())
+            Assert.True(Enabled(app, registration, "updateBtn"))
+            Assert.True(Enabled(app, registration, "deleteBtn"))
+            Assert.False(Enabled(app, registration, "saveBtn"))
+            Assert.False(app.IsShown("userDetails"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateWritesTheChangedBoxesOverThePickedAccount()
+        Using app As New App
+            app.Query("INSERT INTO registration VALUES (2, 'clerk', 'secret', 'Tourism', 'Tourism', 'then')")
+            Dim registration As Form = Pick(app, OpenRegistration(app), "clerk")
+            app.Type(registration, "passTextField", "changed")
+            app.Type(registration, "roleTextField", "Petroleum")
+            app.Type(registration, "departmentTextField", "Petroleum")
+            app.Click(registration, "updateBtn")
+            Assert.Equal("Successfully Updated", app.Answer())
+            Assert.Equal({"2|clerk|changed|Petroleum|Petroleum|then"}, app.Query("SELECT * FROM registration WHERE ID = 2"))
+            Assert.False(Enabled(app, registration, "updateBtn"))
+            Assert.False(Enabled(app, registration, "deleteBtn"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesThePickedAccountOnlyWhenAnsweredYes()
+        Using app As New App
+            app.Query("INSERT INTO registration VALUES (2, 'clerk', 'secret', 'Tourism', 'Tourism', '')")
+            Dim registration As Form = Pick(app, OpenRegistration(app), "clerk")
+            app.Click(registration, "deleteBtn")
+            Assert.Equal("Do you really want to delete this record?", app.Answer("No"))
+            Assert.Equal({"admin", "clerk"}, app.Query("SELECT username FROM registration ORDER BY ID"))
+            app.Click(registration, "deleteBtn")
+            app.Answer("Yes")
+            Assert.Equal("Successfully Deleted", app.Answer())
+            Assert.Equal({"admin"}, app.Query("SELECT username FROM registration"))
+            Assert.False(Enabled(app, registration, "deleteBtn"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ViewUsersAndUserReportShowTheDatabaseEachTimeTheyOpen()
+        Using app As New App
+            app.Login("admin", "admin", "Admin")
+            For Each path As String() In {New String() {"Users", "View Users"}, New String() {"View Reports", "View User Report"}}
+                app.Menu(path)
+                Dim window As Form = app.Window(If(path(0) = "Users", "userDetails", "frmUserReport"))
+                Dim before As String() = Listed(app, window.GetType().Name)
+                app.Ui(Sub() window.Close())
+                app.Query("INSERT INTO registration (username) VALUES ('" & path(1) & "')")
+                app.Menu(path)
+                Assert.Equal(before.Concat({path(1)}), Listed(app, window.GetType().Name))
+            Next
+        End Using
+    End Sub
+End Class

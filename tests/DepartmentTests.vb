@@ -1,0 +1,60 @@
+Public Class DepartmentTests
+
+    Private Shared Sub Navigate(ByVal app As App, ByVal form As Form, ByVal item As String)
+        app.Ui(Sub() CType(app.Find(form, "DepartmentBindingNavigator"), BindingNavigator).Items(item).PerformClick())
+    End Sub
+
+    ''' <summary>
+    ''' Types into the department box, then moves to the ID box: Mono's Validate does nothing, so
+    ''' the typed text reaches the row when the box loses focus.
+    ''' </summary>
+    Private Shared Sub TypeDepartment(ByVal app As App, ByVal form As Form, ByVal name As String)
+        app.Ui(Sub()
+                   form.ActiveControl = app.Find(form, "DepartmentTextBox")
+                   form.ActiveControl.Text = name
+                   form.ActiveControl = app.Find(form, "IDTextBox")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DepartmentAddedEditedAndDeletedInOneWindowIsSavedToTheDatabase()
+        Using app As New App
+            app.Login("admin", "admin", "Admin")
+            app.Menu("Department", "Add Department")
+            Dim form As Form = app.Window("frmAddDepartment")
+            ' Mono's BindingSource.AddNew leaves the position where it was: go to the new row.
+            Navigate(app, form, "BindingNavigatorAddNewItem")
+            Navigate(app, form, "BindingNavigatorMoveLastItem")
+            TypeDepartment(app, form, "Mining")
+            Navigate(app, form, "DepartmentBindingNavigatorSaveItem")
+            Assert.Equal({"8|Mining"}, app.Query("SELECT * FROM department WHERE ID > 7"))
+            ' Mono shows a bound box's new value once the position moves: step back and forth.
+            Navigate(app, form, "BindingNavigatorMovePreviousItem")
+            Navigate(app, form, "BindingNavigatorMoveNextItem")
+            Assert.Equal("8", app.Text(form, "IDTextBox"))
+            TypeDepartment(app, form, "Mines")
+            Navigate(app, form, "DepartmentBindingNavigatorSaveItem")
+            Assert.Equal({"8|Mines"}, app.Query("SELECT * FROM department WHERE ID > 7"))
+            Navigate(app, form, "BindingNavigatorDeleteItem")
+            Navigate(app, form, "DepartmentBindingNavigatorSaveItem")
+            Assert.Empty(app.Query("SELECT * FROM department WHERE ID > 7"))
+            Assert.Equal(7, app.Query("SELECT * FROM department").Length)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ViewDepartmentsListsTheDepartmentsEachTimeItOpens()
+        Using app As New App
+            app.Login("admin", "admin", "Admin")
+            app.Menu("Department", "View Departments")
+            Dim list As Form = app.Window("frmViewDepartment")
+            Dim departments As Func(Of String()) = Function() app.Ui(Function() CType(app.Find(list, "DataGridView1"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("department").Value)).ToArray())
+            Assert.Equal(7, departments().Length)
+            app.Ui(Sub() list.Close())
+            app.Query("INSERT INTO department (department) VALUES ('Mining')")
+            app.Menu("Department", "View Departments")
+            app.Window("frmViewDepartment")
+            Assert.Equal("Mining", departments().Last())
+        End Using
+    End Sub
+End Class
