@@ -16,10 +16,6 @@ Public Class AccountTests
         app.Type(form, "departmentTextField", department)
     End Sub
 
-    Private Shared Function Enabled(ByVal app As App, ByVal form As Form, ByVal name As String) As Boolean
-        Return app.Ui(Function() app.Find(form, name).Enabled)
-    End Function
-
     ''' <summary>The usernames that a list window's grid shows.</summary>
     Private Shared Function Listed(ByVal app As App, ByVal window As String) As String()
         Dim form As Form = app.Window(window)
@@ -46,7 +42,7 @@ Public Class AccountTests
             app.Click(registration, "saveBtn")
             Assert.Equal("Successfully registered", app.Answer())
             Assert.Equal({"1|admin|admin|Admin|Admin|8/1/2026", "2|clerk|secret|Agriculture|Agriculture|" & Date.Today.ToShortDateString()}, app.Query("SELECT * FROM registration ORDER BY ID"))
-            Assert.Contains("clerk", app.Ui(Function() CType(app.Find(registration, "userTextField"), ComboBox).Items.Cast(Of String).ToArray()))
+            app.Expect(True, Function() CType(app.Find(registration, "userTextField"), ComboBox).Items.Contains("clerk"))
             app.Ui(Sub() registration.Close())
             app.Menu("Users", "View Users")
             Assert.Equal({"admin", "clerk"}, Listed(app, "userDetails"))
@@ -82,10 +78,10 @@ Public Class AccountTests
             Fill(app, registration, "2", "clerk", "secret", "Agriculture")
             app.Click(registration, "saveBtn")
             app.Answer()
-            Assert.False(Enabled(app, registration, "saveBtn"))
+            app.Expect(False, Function() app.Find(registration, "saveBtn").Enabled)
             app.Click(registration, "newRecords")
             Assert.Equal({"", "", "", ""}, {"userTextField", "passTextField", "roleTextField", "departmentTextField"}.Select(Function(box) app.Text(registration, box)).ToArray())
-            Assert.True(Enabled(app, registration, "saveBtn"))
+            app.Expect(True, Function() app.Find(registration, "saveBtn").Enabled)
         End Using
     End Sub
 
@@ -95,9 +91,9 @@ Public Class AccountTests
             app.Query("INSERT INTO registration VALUES (2, 'clerk', 'secret', 'Tourism', 'Tourism', '')")
             Dim registration As Form = Pick(app, OpenRegistration(app), "clerk")
             Assert.Equal({"2", "clerk", "secret", "Tourism", "Tourism"}, {"userID", "userTextField", "passTextField", "roleTextField", "departmentTextField"}.Select(Function(box) app.Text(registration, box)).ToArray())
-            Assert.True(Enabled(app, registration, "updateBtn"))
-            Assert.True(Enabled(app, registration, "deleteBtn"))
-            Assert.False(Enabled(app, registration, "saveBtn"))
+            app.Expect(True, Function() app.Find(registration, "updateBtn").Enabled)
+            app.Expect(True, Function() app.Find(registration, "deleteBtn").Enabled)
+            app.Expect(False, Function() app.Find(registration, "saveBtn").Enabled)
             Assert.False(app.IsShown("userDetails"))
         End Using
     End Sub
@@ -113,8 +109,8 @@ Public Class AccountTests
             app.Click(registration, "updateBtn")
             Assert.Equal("Successfully Updated", app.Answer())
             Assert.Equal({"2|clerk|changed|Petroleum|Petroleum|then"}, app.Query("SELECT * FROM registration WHERE ID = 2"))
-            Assert.False(Enabled(app, registration, "updateBtn"))
-            Assert.False(Enabled(app, registration, "deleteBtn"))
+            app.Expect(False, Function() app.Find(registration, "updateBtn").Enabled)
+            app.Expect(False, Function() app.Find(registration, "deleteBtn").Enabled)
         End Using
     End Sub
 
@@ -130,7 +126,7 @@ Public Class AccountTests
             app.Answer("Yes")
             Assert.Equal("Successfully Deleted", app.Answer())
             Assert.Equal({"admin"}, app.Query("SELECT username FROM registration"))
-            Assert.False(Enabled(app, registration, "deleteBtn"))
+            app.Expect(False, Function() app.Find(registration, "deleteBtn").Enabled)
         End Using
     End Sub
 

@@ -34,8 +34,8 @@ Public Class LoginTests
             app.Login("admin", "wrong", "Admin")
             Assert.Equal("Login is Failed...Try again !", app.Answer())
             Dim login As Form = app.Window("LoginForm")
-            Assert.Equal("", app.Text(login, "UserTextField"))
-            Assert.Equal("", app.Text(login, "passTextField"))
+            app.Expect("", Function() app.Find(login, "UserTextField").Text)
+            app.Expect("", Function() app.Find(login, "passTextField").Text)
             Assert.False(app.IsShown("frmMain"))
         End Using
     End Sub
@@ -47,8 +47,8 @@ Public Class LoginTests
             app.Type(login, "UserTextField", "admin")
             app.Type(login, "passTextField", "admin")
             app.Click(login, "cancelBtn")
-            Assert.Equal("", app.Text(login, "UserTextField"))
-            Assert.Equal("", app.Text(login, "passTextField"))
+            app.Expect("", Function() app.Find(login, "UserTextField").Text)
+            app.Expect("", Function() app.Find(login, "passTextField").Text)
             Assert.Equal("", app.Text(login, "departmentTextField"))
         End Using
     End Sub
@@ -60,8 +60,8 @@ Public Class LoginTests
             app.Menu("Logout")
             Dim login As Form = app.Window("LoginForm")
             Assert.False(app.IsShown("frmMain"))
-            Assert.Equal("", app.Text(login, "UserTextField"))
-            Assert.Equal("", app.Text(login, "passTextField"))
+            app.Expect("", Function() app.Find(login, "UserTextField").Text)
+            app.Expect("", Function() app.Find(login, "passTextField").Text)
             app.Login("admin", "admin", "Admin")
             app.Window("frmMain")
             Assert.False(app.IsShown("LoginForm"))
