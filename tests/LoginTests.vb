@@ -47,8 +47,8 @@ Public Class LoginTests
             app.Type(login, "UserTextField", "admin")
             app.Type(login, "passTextField", "admin")
             app.Click(login, "cancelBtn")
-            app.Expect("", Function() app.Find(login, "UserTextField").Text)
-            app.Expect("", Function() app.Find(login, "passTextField").Text)
+            Assert.Equal("", app.Text(login, "UserTextField"))
+            Assert.Equal("", app.Text(login, "passTextField"))
             Assert.Equal("", app.Text(login, "departmentTextField"))
         End Using
     End Sub
@@ -60,8 +60,8 @@ Public Class LoginTests
             app.Menu("Logout")
             Dim login As Form = app.Window("LoginForm")
             Assert.False(app.IsShown("frmMain"))
-            app.Expect("", Function() app.Find(login, "UserTextField").Text)
-            app.Expect("", Function() app.Find(login, "passTextField").Text)
+            Assert.Equal("", app.Text(login, "UserTextField"))
+            Assert.Equal("", app.Text(login, "passTextField"))
             app.Login("admin", "admin", "Admin")
             app.Window("frmMain")
             Assert.False(app.IsShown("LoginForm"))
