@@ -43,7 +43,7 @@ Public Class AccountTests
             Assert.Equal("Successfully registered", app.Answer())
             Assert.Equal({"1|admin|admin|Admin|Admin|8/1/2026", "2|clerk|secret|Agriculture|Agriculture|" & Date.Today.ToShortDateString()}, app.Query("SELECT * FROM registration ORDER BY ID"))
             app.Expect(True, Function() CType(app.Find(registration, "userTextField"), ComboBox).Items.Contains("clerk"))
-            app.Ui(Sub() registration.Close())
+            app.Close(registration)
             app.Menu("Users", "View Users")
             Assert.Equal({"admin", "clerk"}, Listed(app, "userDetails"))
         End Using
@@ -138,10 +138,11 @@ Public Class AccountTests
                 app.Menu(path)
                 Dim window As Form = app.Window(If(path(0) = "Users", "userDetails", "frmUserReport"))
                 Dim before As String() = Listed(app, window.GetType().Name)
-                app.Ui(Sub() window.Close())
+                app.Close(window)
                 app.Query("INSERT INTO registration (username) VALUES ('" & path(1) & "')")
                 app.Menu(path)
                 Assert.Equal(before.Concat({path(1)}), Listed(app, window.GetType().Name))
+                app.Close(window)
             Next
         End Using
     End Sub

@@ -87,9 +87,16 @@ Public NotInheritable Class App
         loginForm.BeginInvoke(New Action(Sub() CType(Find(form, name), Button).PerformClick()))
     End Sub
 
-    ''' <summary>Clicks a menu item of the dashboard by its path of texts.</summary>
+    ''' <summary>Closes a window as its close box would, and waits until the dialog that showed it has returned.</summary>
+    Public Sub Close(ByVal form As Form)
+        Ui(Sub() form.Close())
+        WaitFor(Function() Not Ui(Function() form.Modal))
+    End Sub
+
+    ''' <summary>Clicks a menu item of the dashboard by its path of texts, once no dialog holds the dashboard.</summary>
     Public Sub Menu(ByVal ParamArray path() As String)
         Dim dashboard As Form = Window("frmMain")
+        WaitFor(Function() Ui(Function() dashboard.Enabled))
         loginForm.BeginInvoke(New Action(
             Sub()
                 Dim items As ToolStripItemCollection = CType(Find(dashboard, "MenuStrip1"), MenuStrip).Items

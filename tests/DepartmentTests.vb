@@ -50,7 +50,7 @@ Public Class DepartmentTests
             Dim list As Form = app.Window("frmViewDepartment")
             Dim departments As Func(Of String()) = Function() app.Ui(Function() CType(app.Find(list, "DataGridView1"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("department").Value)).ToArray())
             Assert.Equal(7, departments().Length)
-            app.Ui(Sub() list.Close())
+            app.Close(list)
             app.Query("INSERT INTO department (department) VALUES ('Mining')")
             app.Menu("Department", "View Departments")
             app.Window("frmViewDepartment")
