@@ -64,6 +64,7 @@ Public Class AccountTests
             Fill(app, registration, "2", "admin", "secret", "Agriculture")
             app.Click(registration, "saveBtn")
             Assert.Equal("User Name or ID already Exist", app.Answer())
+            app.Expect("", Function() app.Find(registration, "userTextField").Text)
             Fill(app, registration, "1", "clerk", "secret", "Agriculture")
             app.Click(registration, "saveBtn")
             Assert.Equal("User Name or ID already Exist", app.Answer())

@@ -109,14 +109,16 @@ Public NotInheritable Class App
             End Sub))
     End Sub
 
-    ''' <summary>Waits for a message box, answers it with the button of that caption and gives its text.</summary>
+    ''' <summary>Waits for a message box, answers it with the button of that caption, waits until it has returned and gives its text.</summary>
     Public Function Answer(Optional ByVal button As String = "OK") As String
         Dim box As Form = Window("MessageBoxForm")
-        Return Ui(Function()
-                      Dim message As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                      box.Controls.OfType(Of Button).Single(Function(b) b.Text.Replace("&", "") = button).PerformClick()
-                      Return message
-                  End Function)
+        Dim message As String = Ui(Function()
+                                       Dim text As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                       box.Controls.OfType(Of Button).Single(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+                                       Return text
+                                   End Function)
+        WaitFor(Function() Not Ui(Function() box.Modal))
+        Return message
     End Function
 
     ''' <summary>Asserts what the window shows once the code that a message box held up has run on.</summary>
