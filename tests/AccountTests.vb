@@ -18,8 +18,7 @@ Public Class AccountTests
 
     ''' <summary>The usernames that a list window's grid shows.</summary>
     Private Shared Function Listed(ByVal app As App, ByVal window As String) As String()
-        Dim form As Form = app.Window(window)
-        Return app.Ui(Function() CType(app.Find(form, "DataGridView1"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("username").Value)).ToArray())
+        Return app.Column(app.Window(window), "username")
     End Function
 
     ''' <summary>Get Data, then a double-click on the account's row in userDetails.</summary>

@@ -78,6 +78,11 @@ Public NotInheritable Class App
         Return Ui(Function() Find(form, name).Text)
     End Function
 
+    ''' <summary>The values that a list window's grid shows in that column.</summary>
+    Public Function Column(ByVal form As Form, ByVal name As String) As String()
+        Return Ui(Function() CType(Find(form, "DataGridView1"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToArray())
+    End Function
+
     Public Sub Type(ByVal form As Form, ByVal name As String, ByVal value As String)
         Ui(Sub() Find(form, name).Text = value)
     End Sub

@@ -48,7 +48,7 @@ Public Class DepartmentTests
             app.Login("admin", "admin", "Admin")
             app.Menu("Department", "View Departments")
             Dim list As Form = app.Window("frmViewDepartment")
-            Dim departments As Func(Of String()) = Function() app.Ui(Function() CType(app.Find(list, "DataGridView1"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("department").Value)).ToArray())
+            Dim departments As Func(Of String()) = Function() app.Column(list, "department")
             Assert.Equal(7, departments().Length)
             app.Close(list)
             app.Query("INSERT INTO department (department) VALUES ('Mining')")

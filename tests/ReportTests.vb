@@ -45,7 +45,7 @@ Public Class ReportTests
             app.Login("admin", "admin", "Admin")
             app.Menu("View Reports", "View Agriculture Reports")
             Dim list As Form = app.Window("frmAgricReport")
-            Assert.Equal({"Harvest", "Rainfall"}, app.Ui(Function() CType(app.Find(list, "DataGridView1"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("title").Value)).ToArray()))
+            Assert.Equal({"Harvest", "Rainfall"}, app.Column(list, "title"))
         End Using
     End Sub
 
