@@ -41,7 +41,7 @@ Public Class AccountTests
             app.Click(registration, "saveBtn")
             Assert.Equal("Successfully registered", app.Answer())
             Assert.Equal({"1|admin|admin|Admin|Admin|8/1/2026", "2|clerk|secret|Agriculture|Agriculture|" & Date.Today.ToShortDateString()}, app.Query("SELECT * FROM registration ORDER BY ID"))
-            app.Expect(True, Function() CType(app.Find(registration, "userTextField"), ComboBox).Items.Contains("clerk"))
+            Assert.Contains("clerk", app.Ui(Function() CType(app.Find(registration, "userTextField"), ComboBox).Items.Cast(Of String).ToArray()))
             app.Close(registration)
             app.Menu("Users", "View Users")
             Assert.Equal({"admin", "clerk"}, Listed(app, "userDetails"))
@@ -63,7 +63,7 @@ Public Class AccountTests
             Fill(app, registration, "2", "admin", "secret", "Agriculture")
             app.Click(registration, "saveBtn")
             Assert.Equal("User Name or ID already Exist", app.Answer())
-            app.Expect("", Function() app.Find(registration, "userTextField").Text)
+            Assert.Equal("", app.Text(registration, "userTextField"))
             Fill(app, registration, "1", "clerk", "secret", "Agriculture")
             app.Click(registration, "saveBtn")
             Assert.Equal("User Name or ID already Exist", app.Answer())
@@ -78,10 +78,10 @@ Public Class AccountTests
             Fill(app, registration, "2", "clerk", "secret", "Agriculture")
             app.Click(registration, "saveBtn")
             app.Answer()
-            app.Expect(False, Function() app.Find(registration, "saveBtn").Enabled)
+            Assert.False(app.Ui(Function() app.Find(registration, "saveBtn").Enabled))
             app.Click(registration, "newRecords")
             Assert.Equal({"", "", "", ""}, {"userTextField", "passTextField", "roleTextField", "departmentTextField"}.Select(Function(box) app.Text(registration, box)).ToArray())
-            app.Expect(True, Function() app.Find(registration, "saveBtn").Enabled)
+            Assert.True(app.Ui(Function() app.Find(registration, "saveBtn").Enabled))
         End Using
     End Sub
 
@@ -91,9 +91,9 @@ Public Class AccountTests
             app.Query("INSERT INTO registration VALUES (2, 'clerk', 'secret', 'Tourism', 'Tourism', '')")
             Dim registration As Form = Pick(app, OpenRegistration(app), "clerk")
             Assert.Equal({"2", "clerk", "secret", "Tourism", "Tourism"}, {"userID", "userTextField", "passTextField", "roleTextField", "departmentTextField"}.Select(Function(box) app.Text(registration, box)).ToArray())
-            app.Expect(True, Function() app.Find(registration, "updateBtn").Enabled)
-            app.Expect(True, Function() app.Find(registration, "deleteBtn").Enabled)
-            app.Expect(False, Function() app.Find(registration, "saveBtn").Enabled)
+            Assert.True(app.Ui(Function() app.Find(registration, "updateBtn").Enabled))
+            Assert.True(app.Ui(Function() app.Find(registration, "deleteBtn").Enabled))
+            Assert.False(app.Ui(Function() app.Find(registration, "saveBtn").Enabled))
             Assert.False(app.IsShown("userDetails"))
         End Using
     End Sub
@@ -109,8 +109,8 @@ Public Class AccountTests
             app.Click(registration, "updateBtn")
             Assert.Equal("Successfully Updated", app.Answer())
             Assert.Equal({"2|clerk|changed|Petroleum|Petroleum|then"}, app.Query("SELECT * FROM registration WHERE ID = 2"))
-            app.Expect(False, Function() app.Find(registration, "updateBtn").Enabled)
-            app.Expect(False, Function() app.Find(registration, "deleteBtn").Enabled)
+            Assert.False(app.Ui(Function() app.Find(registration, "updateBtn").Enabled))
+            Assert.False(app.Ui(Function() app.Find(registration, "deleteBtn").Enabled))
         End Using
     End Sub
 
@@ -126,7 +126,7 @@ Public Class AccountTests
             app.Answer("Yes")
             Assert.Equal("Successfully Deleted", app.Answer())
             Assert.Equal({"admin"}, app.Query("SELECT username FROM registration"))
-            app.Expect(False, Function() app.Find(registration, "deleteBtn").Enabled)
+            Assert.False(app.Ui(Function() app.Find(registration, "deleteBtn").Enabled))
         End Using
     End Sub
 

@@ -126,15 +126,6 @@ Public NotInheritable Class App
         Return message
     End Function
 
-    ''' <summary>Asserts what the window shows once the code that a message box held up has run on.</summary>
-    Public Sub Expect(Of T)(ByVal expected As T, ByVal actual As Func(Of T))
-        Dim deadline As Date = Date.Now.AddSeconds(10)
-        Do Until Object.Equals(Ui(actual), expected) OrElse Date.Now > deadline
-            Thread.Sleep(50)
-        Loop
-        Assert.Equal(expected, Ui(actual))
-    End Sub
-
     ''' <summary>Logs in from the Login Form as a user would.</summary>
     Public Sub Login(ByVal user As String, ByVal password As String, ByVal department As String)
         Dim form As Form = Window("LoginForm")

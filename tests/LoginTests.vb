@@ -34,8 +34,8 @@ Public Class LoginTests
             app.Login("admin", "wrong", "Admin")
             Assert.Equal("Login is Failed...Try again !", app.Answer())
             Dim login As Form = app.Window("LoginForm")
-            app.Expect("", Function() app.Find(login, "UserTextField").Text)
-            app.Expect("", Function() app.Find(login, "passTextField").Text)
+            Assert.Equal("", app.Text(login, "UserTextField"))
+            Assert.Equal("", app.Text(login, "passTextField"))
             Assert.False(app.IsShown("frmMain"))
         End Using
     End Sub
