@@ -4,15 +4,11 @@ Public Class DepartmentTests
         app.Ui(Sub() CType(app.Find(form, "DepartmentBindingNavigator"), BindingNavigator).Items(item).PerformClick())
     End Sub
 
-    ''' <summary>
-    ''' Types into the department box, then moves to the ID box: Mono's Validate does nothing, so
-    ''' the typed text reaches the row when the box loses focus.
-    ''' </summary>
+    ''' <summary>Clicks into the department box and types there; the box keeps the focus through Save.</summary>
     Private Shared Sub TypeDepartment(ByVal app As App, ByVal form As Form, ByVal name As String)
         app.Ui(Sub()
                    form.ActiveControl = app.Find(form, "DepartmentTextBox")
                    form.ActiveControl.Text = name
-                   form.ActiveControl = app.Find(form, "IDTextBox")
                End Sub)
     End Sub
 
@@ -22,22 +18,19 @@ Public Class DepartmentTests
             app.Login("admin", "admin", "Admin")
             app.Menu("Department", "Add Department")
             Dim form As Form = app.Window("frmAddDepartment")
-            ' Mono's BindingSource.AddNew leaves the position where it was: go to the new row.
             Navigate(app, form, "BindingNavigatorAddNewItem")
-            Navigate(app, form, "BindingNavigatorMoveLastItem")
+            Dim navigator As BindingNavigator = CType(app.Find(form, "DepartmentBindingNavigator"), BindingNavigator)
+            Assert.Equal({"8", "of 8", ""}, app.Ui(Function() {navigator.PositionItem.Text, navigator.CountItem.Text, app.Text(form, "DepartmentTextBox")}))
             TypeDepartment(app, form, "Mining")
             Navigate(app, form, "DepartmentBindingNavigatorSaveItem")
             Assert.Equal({"8|Mining"}, app.Query("SELECT * FROM department WHERE ID > 7"))
-            ' Mono shows a bound box's new value once the position moves: step back and forth.
-            Navigate(app, form, "BindingNavigatorMovePreviousItem")
-            Navigate(app, form, "BindingNavigatorMoveNextItem")
-            Assert.Equal("8", app.Text(form, "IDTextBox"))
             TypeDepartment(app, form, "Mines")
             Navigate(app, form, "DepartmentBindingNavigatorSaveItem")
             Assert.Equal({"8|Mines"}, app.Query("SELECT * FROM department WHERE ID > 7"))
             Navigate(app, form, "BindingNavigatorDeleteItem")
             Navigate(app, form, "DepartmentBindingNavigatorSaveItem")
             Assert.Empty(app.Query("SELECT * FROM department WHERE ID > 7"))
+            Assert.Equal({"Admin", "Petroleum"}, app.Query("SELECT department FROM department WHERE ID < 3"))
             Assert.Equal(7, app.Query("SELECT * FROM department").Length)
         End Using
     End Sub
