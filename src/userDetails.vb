@@ -9,12 +9,13 @@ Public Class userDetails
 
     ''' <summary>
     ''' Double-clicking an account puts it into registration's boxes for Update or Delete.
-    ''' Registration is shown first, because its Load turns those buttons off.
+    ''' Registration is shown first, because its Load turns those buttons off. The list closes
+    ''' rather than hides: under Mono a form shown, hidden and then shown as a dialog stays disabled.
     ''' </summary>
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
         Dim account As DataRowView = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView)
-        Me.Hide()
+        Me.Close()
         registration.Show()
         registration.userID.Text = account("ID").ToString
         registration.userTextField.Text = account("username").ToString
@@ -24,5 +25,12 @@ Public Class userDetails
         registration.updateBtn.Enabled = True
         registration.deleteBtn.Enabled = True
         registration.saveBtn.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' The list that Get Data opened (not as a dialog) brings back registration, which Get Data hid.
+    ''' </summary>
+    Private Sub userDetails_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not Modal Then registration.Show()
     End Sub
 End Class

@@ -21,16 +21,20 @@ Public Class AccountTests
         Return app.Column(app.Window(window), "username")
     End Function
 
-    ''' <summary>Get Data, then a double-click on the account's row in userDetails.</summary>
-    Private Shared Function Pick(ByVal app As App, ByVal registration As Form, ByVal user As String) As Form
-        app.Click(registration, "getDetails")
-        Dim details As Form = app.Window("userDetails")
+    ''' <summary>A double-click on the account's row in a userDetails window.</summary>
+    Private Shared Function Choose(ByVal app As App, ByVal details As Form, ByVal user As String) As Form
         app.Ui(Sub()
                    Dim grid As DataGridView = CType(app.Find(details, "DataGridView1"), DataGridView)
                    Dim row As Integer = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("username").Value) = user).Index
                    GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row)})
                End Sub)
         Return app.Window("registration")
+    End Function
+
+    ''' <summary>Get Data, then a double-click on the account's row in userDetails.</summary>
+    Private Shared Function Pick(ByVal app As App, ByVal registration As Form, ByVal user As String) As Form
+        app.Click(registration, "getDetails")
+        Return Choose(app, app.Window("userDetails"), user)
     End Function
 
     <Fact>
@@ -86,7 +90,7 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub ChoosingAnAccountFromGetDataFillsTheBoxesForUpdateAndDelete()
+    Public Sub ChoosingAnAccountFromGetDataOrViewUsersFillsTheBoxesForUpdateAndDelete()
         Using app As New App
             app.Query("INSERT INTO registration VALUES (2, 'clerk', 'secret', 'Tourism', 'Tourism', '')")
             Dim registration As Form = Pick(app, OpenRegistration(app), "clerk")
@@ -95,6 +99,31 @@ Public Class AccountTests
             Assert.True(app.Ui(Function() app.Find(registration, "deleteBtn").Enabled))
             Assert.False(app.Ui(Function() app.Find(registration, "saveBtn").Enabled))
             Assert.False(app.IsShown("userDetails"))
+            app.Close(registration)
+            app.Menu("Users", "View Users")
+            Dim details As Form = app.Window("userDetails")
+            Assert.True(app.Ui(Function() details.Enabled))
+            Assert.Equal({"admin", "clerk"}, app.Column(details, "username"))
+            registration = Choose(app, details, "admin")
+            Assert.Equal({"1", "admin"}, {"userID", "userTextField"}.Select(Function(box) app.Text(registration, box)).ToArray())
+            Assert.True(app.Ui(Function() app.Find(registration, "updateBtn").Enabled))
+            Assert.False(app.IsShown("userDetails"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingGetDataWithoutChoosingBringsRegistrationBack()
+        Using app As New App
+            Dim registration As Form = OpenRegistration(app)
+            app.Click(registration, "getDetails")
+            app.Close(app.Window("userDetails"))
+            registration = app.Window("registration")
+            Assert.True(app.Ui(Function() registration.Enabled))
+            app.Close(registration)
+            app.Menu("Users", "View Users")
+            Assert.Equal({"admin"}, Listed(app, "userDetails"))
+            app.Close(app.Window("userDetails"))
+            Assert.False(app.IsShown("registration"))
         End Using
     End Sub
 
