@@ -15,11 +15,11 @@ Public Class LoginForm
             Exit Sub
         End If
 
+        Dim databaseConnection As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;" & _
+                                                       "Data Source=|DataDirectory|\economic_growth.accdb;" & _
+                                                       "Persist Security Info=False;")
         Try
 
-            Dim databaseConnection As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;" & _
-                                                           "Data Source=|DataDirectory|\economic_growth.accdb;" & _
-                                                           "Persist Security Info=False;")
             Dim databaseCommand As New OleDbCommand("SELECT username,password,department FROM registration" & _
                                                     " WHERE username = @username AND password = @password" & _
                                                     " AND role = @role", databaseConnection)
@@ -99,7 +99,9 @@ Public Class LoginForm
             databaseConnection.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            databaseConnection.Close()
         End Try
 
     End Sub

@@ -25,7 +25,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub MissingOrWrongCredentialsGiveTheirMessageAndOpenNothing()
+    Public Sub MissingOrWrongCredentialsOrAFailingQueryGiveTheirMessageAndOpenNothing()
         Using app As New App
             app.Login("", "admin", "Admin")
             Assert.Equal("Please enter Username", app.Answer())
@@ -37,6 +37,10 @@ Public Class LoginTests
             Assert.Equal("", app.Text(login, "UserTextField"))
             Assert.Equal("", app.Text(login, "passTextField"))
             Assert.False(app.IsShown("frmMain"))
+            app.Query("DROP TABLE registration")
+            app.Login("admin", "admin", "Admin")
+            Assert.Contains("no such table: registration", app.Answer())
+            Assert.True(app.IsShown("LoginForm"))
         End Using
     End Sub
 
