@@ -14,7 +14,7 @@ Public Class AddUser
     End Sub
     Sub fillComboDeparment()
         Try
-            Dim con As New OleDbConnection(cs)
+            con = New OleDbConnection(cs)
 
             con.Open()
 
@@ -41,6 +41,8 @@ Public Class AddUser
         Catch ex As Exception
             MessageBox.Show(ex.Message)
 
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -70,6 +72,8 @@ Public Class AddUser
 
         Catch ex As Exception
             MsgBox(ex.Message, vbCritical)
+        Finally
+            con.Close()
         End Try
 
     End Sub
