@@ -55,6 +55,8 @@ Public Class registration
                 End If
                 Exit Sub
             Else
+                rdr.Close()
+                con.Close()
                 con = New OleDbConnection(cs)
                 con.Open()
 
@@ -84,6 +86,8 @@ Public Class registration
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub newRecords_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles newRecords.Click
@@ -139,6 +143,8 @@ Public Class registration
             fillCombo()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -176,6 +182,8 @@ Public Class registration
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
     Public Sub fillComboDeparment()
@@ -196,6 +204,8 @@ Public Class registration
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -228,6 +238,8 @@ Public Class registration
             If con.State = ConnectionState.Open Then con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub Registration_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
