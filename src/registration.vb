@@ -226,7 +226,6 @@ Public Class registration
             x = cmd.ExecuteNonQuery
             If x > 0 Then
                 MessageBox.Show("Successfully Deleted", "Records", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Exit Sub
             Else
                 MsgBox("Sorry no record deleted")
             End If
